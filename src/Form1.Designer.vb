@@ -266,7 +266,7 @@ Partial Class Form1
         Me.CheckBox5.Size = New System.Drawing.Size(91, 17)
         Me.CheckBox5.TabIndex = 15
         Me.CheckBox5.Text = "Show wave 1"
-        Me.ToolTip1.SetToolTip(Me.CheckBox5, "Select to display the left to right wave")
+        Me.ToolTip1.SetToolTip(Me.CheckBox5, "Select to display the right to left wave")
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'CheckBox6
@@ -279,7 +279,7 @@ Partial Class Form1
         Me.CheckBox6.Size = New System.Drawing.Size(91, 17)
         Me.CheckBox6.TabIndex = 16
         Me.CheckBox6.Text = "Show wave 2"
-        Me.ToolTip1.SetToolTip(Me.CheckBox6, "Select to display the right to left wave")
+        Me.ToolTip1.SetToolTip(Me.CheckBox6, "Select to display the left to right wave")
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'PictureBox2

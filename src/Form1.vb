@@ -193,6 +193,87 @@ Public Class Form1
         angle = ToolStripTextBox1.Text
         SineToolStripMenuItem.Text = sine(angle)
     End Sub
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Each tick moves both waves 10 pixels on and draws the picture anew.
+        frame += 10
+        rframe += 10
+        Dim picture As New Bitmap(PictureBox1.Width, PictureBox1.Height)
+        Dim g As Graphics = Graphics.FromImage(picture)
+        Dim middle As Integer = PictureBox1.Height \ 2
+        If CheckBox2.Checked Then g.DrawLine(New Pen(PictureBox2.BackColor), 0, middle, PictureBox1.Width, middle)
+        If wave1 And CheckBox5.Checked Then draw(g, wave1col, 1, 1)
+        If wave2 And CheckBox6.Checked Then draw(g, wave2col, 2, 2)
+        If CheckBox1.Checked And (wave1 Or wave2) Then draw(g, PictureBox3.BackColor, 1, 2)
+        If CheckBox4.Checked Then
+            ' The orbs keep their x and ride up and down on the wave orb_direction names.
+            For x As Integer = 25 To PictureBox1.Width Step 50
+                g.FillEllipse(New SolidBrush(PictureBox4.BackColor), x - orb_size \ 2, middle - waveheight(orb_direction, x) - orb_size \ 2, orb_size, orb_size)
+            Next
+        End If
+        g.Dispose()
+        Dim old As Image = PictureBox1.Image
+        PictureBox1.Image = picture
+        If old IsNot Nothing Then old.Dispose()
+    End Sub
+    ''' <summary>
+    ''' The height in pixels at x of wave 1 or 2, or 0 while that wave is not set or not shown.
+    ''' Wave 1 moves right to left with frame, wave 2 left to right with rframe.
+    ''' </summary>
+    Private Function waveheight(ByVal wave As Integer, ByVal x As Integer) As Integer
+        Dim angle As Integer
+        If wave = 1 And wave1 And CheckBox5.Checked Then
+            angle = ((x + frame) Mod (100 * wave1wav)) * 360 \ (100 * wave1wav)
+            Return wave1amp * sine(angle)
+        ElseIf wave = 2 And wave2 And CheckBox6.Checked Then
+            angle = (x + 100 * wave2wav - rframe Mod (100 * wave2wav)) * 360 \ (100 * wave2wav)
+            Return wave2amp * sine(angle)
+        End If
+        Return 0
+    End Function
+    ''' <summary>
+    ''' Draws the sum of waves first to last across the picture, every pixel or, with "Sketchy
+    ''' lines", every tenth, joining each point to the last while "Show continuous" is checked.
+    ''' </summary>
+    Private Sub draw(ByVal g As Graphics, ByVal colour As Color, ByVal first As Integer, ByVal last As Integer)
+        Dim stepx As Integer = 1
+        If CheckBox7.Checked Then stepx = 10
+        m_Drawing = False
+        For x As Integer = 0 To PictureBox1.Width - 1 Step stepx
+            Dim y As Integer = PictureBox1.Height \ 2
+            For wave As Integer = first To last
+                y -= waveheight(wave, x)
+            Next
+            m_newpoint = New Point(x, y)
+            If CheckBox3.Checked And m_Drawing Then
+                g.DrawLine(New Pen(colour), m_LastPoint, m_newpoint)
+            Else
+                g.FillRectangle(New SolidBrush(colour), x, y, 2, 2)
+            End If
+            m_LastPoint = m_newpoint
+            m_Drawing = True
+        Next
+    End Sub
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' Unlike Pause, Stop puts the waves back to the start and clears the picture.
+        Timer1.Stop()
+        frame = 0
+        rframe = 0
+        PictureBox1.Image = Nothing
+    End Sub
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ColorDialog1.ShowDialog()
+        ' PictureBox2 is the swatch under this button that keeps the axis colour.
+        PictureBox2.BackColor = ColorDialog1.Color
+    End Sub
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        wave1 = False
+        wave2 = False
+        PictureBox1.Image = Nothing
+    End Sub
+    Private Sub ChooseBackColourToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseBackColourToolStripMenuItem.Click
+        ColorDialog1.ShowDialog()
+        PictureBox1.BackColor = ColorDialog1.Color
+    End Sub
     Private Sub ToolStripTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Click
     End Sub
 
