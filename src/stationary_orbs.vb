@@ -1,5 +1,5 @@
 Public Class stationary_orbs
-    Private Sub stationary_orbs_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub stationary_orbs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Shows the values Form1 holds, keeping a usable size and wave 1 while it holds 0.
         If Form1.orb_size > 0 Then NumericUpDown1.Value = Form1.orb_size
         RadioButton2.Checked = (Form1.orb_direction = 2)

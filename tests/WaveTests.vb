@@ -77,24 +77,26 @@ Public Class WaveTests
     <Fact>
     Public Sub OptionsShowsFormValuesAndOkWritesThem()
         Dim dialog = wave_program.My.MyProject.Forms.stationary_orbs
-        Dim shown As Object() = Nothing
+        Dim shown As New List(Of Object())
         Dim size As Integer = 16
         AddHandler dialog.VisibleChanged, Sub()
                                               If Not dialog.Visible Then Return
-                                              shown = {dialog.NumericUpDown1.Value, dialog.RadioButton1.Checked, dialog.PictureBox1.BackColor.ToArgb()}
+                                              shown.Add({dialog.NumericUpDown1.Value, dialog.RadioButton1.Checked, dialog.PictureBox1.BackColor.ToArgb()})
                                               dialog.NumericUpDown1.Value = size
                                               dialog.RadioButton2.Checked = True
                                               dialog.PictureBox1.BackColor = Color.FromArgb(size, size, size)
                                           End Sub
         Answer(form.Button7, dialog, dialog.OK_Button)
-        Assert.Equal(New Object() {10D, True, Color.Yellow.ToArgb()}, shown)
         Dim written = {16, 2, Color.FromArgb(16, 16, 16).ToArgb()}
         Assert.Equal(written, {form.orb_size, form.orb_direction, form.PictureBox4.BackColor.ToArgb()})
 
         size = 30
         Answer(form.Button7, dialog, dialog.Cancel_Button)
-        Assert.Equal(New Object() {16D, False, written(2)}, shown)
         Assert.Equal(written, {form.orb_size, form.orb_direction, form.PictureBox4.BackColor.ToArgb()})
+        Answer(form.Button7, dialog, dialog.Cancel_Button)
+        ' First a usable size and wave 1 for Form1's zeros, then what Form1 holds, not what was cancelled.
+        Assert.Equal(New Object() {10D, True, Color.Yellow.ToArgb()}, shown(0))
+        Assert.Equal(New Object() {16D, False, written(2)}, shown(2))
     End Sub
 
     <Fact>
