@@ -1,7 +1,7 @@
 Public Class stationary_orbs
     Private Sub stationary_orbs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Shows the values Form1 holds, keeping a usable size and wave 1 while it holds 0.
-        If Form1.orb_size > 0 Then NumericUpDown1.Value = Form1.orb_size
+        If Form1.orb_size > 0 Then NumericUpDown1.Value = Form1.orb_size Else NumericUpDown1.Value = 10
         RadioButton2.Checked = (Form1.orb_direction = 2)
         RadioButton1.Checked = Not RadioButton2.Checked
         PictureBox1.BackColor = Form1.PictureBox4.BackColor

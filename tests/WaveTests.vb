@@ -78,7 +78,7 @@ Public Class WaveTests
     Public Sub OptionsShowsFormValuesAndOkWritesThem()
         Dim dialog = wave_program.My.MyProject.Forms.stationary_orbs
         Dim shown As New List(Of Object())
-        Dim size As Integer = 16
+        Dim size As Integer = 30
         AddHandler dialog.VisibleChanged, Sub()
                                               If Not dialog.Visible Then Return
                                               shown.Add({dialog.NumericUpDown1.Value, dialog.RadioButton1.Checked, dialog.PictureBox1.BackColor.ToArgb()})
@@ -86,16 +86,18 @@ Public Class WaveTests
                                               dialog.RadioButton2.Checked = True
                                               dialog.PictureBox1.BackColor = Color.FromArgb(size, size, size)
                                           End Sub
+        Answer(form.Button7, dialog, dialog.Cancel_Button)
+        Assert.Equal({0, 0, Color.Yellow.ToArgb()}, {form.orb_size, form.orb_direction, form.PictureBox4.BackColor.ToArgb()})
+        size = 16
         Answer(form.Button7, dialog, dialog.OK_Button)
         Dim written = {16, 2, Color.FromArgb(16, 16, 16).ToArgb()}
         Assert.Equal(written, {form.orb_size, form.orb_direction, form.PictureBox4.BackColor.ToArgb()})
-
         size = 30
         Answer(form.Button7, dialog, dialog.Cancel_Button)
         Assert.Equal(written, {form.orb_size, form.orb_direction, form.PictureBox4.BackColor.ToArgb()})
-        Answer(form.Button7, dialog, dialog.Cancel_Button)
-        ' First a usable size and wave 1 for Form1's zeros, then what Form1 holds, not what was cancelled.
-        Assert.Equal(New Object() {10D, True, Color.Yellow.ToArgb()}, shown(0))
+        ' Each time it opens it shows what Form1 holds, not what was cancelled: first a usable
+        ' size and wave 1 for Form1's zeros.
+        Assert.Equal(New Object() {10D, True, Color.Yellow.ToArgb()}, shown(1))
         Assert.Equal(New Object() {16D, False, written(2)}, shown(2))
     End Sub
 
