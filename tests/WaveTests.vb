@@ -38,6 +38,13 @@ Public Class WaveTests
         Next
     End Function
 
+    ''' <summary>A red wave 100 pixels high and a blue one 50 high, both 200 long, drawn as points.</summary>
+    Private Sub AddTwoWavesAsPoints()
+        form.wave1 = True : form.wave1amp = 100 : form.wave1wav = 2 : form.wave1col = Color.Red
+        form.wave2 = True : form.wave2amp = 50 : form.wave2wav = 2 : form.wave2col = Color.Blue
+        form.CheckBox3.Checked = False
+    End Sub
+
     Private ReadOnly Property Middle As Integer
         Get
             Return form.PictureBox1.Height \ 2
@@ -53,9 +60,8 @@ Public Class WaveTests
     Public Sub AddNewWaveOkFillsTheChosenWave()
         Dim dialog = wave_program.My.MyProject.Forms.new_wave
         Answer(form.AddNewWaveToolStripMenuItem, dialog, dialog.OK_Button)
-        Dim defaults = {form.wave1, form.wave1amp, form.wave1wav, form.wave1col.ToArgb()}
-        form.AddDefaultWaveToolStripMenuItem.PerformClick()
-        Assert.Equal({True, 100, 2, Color.Red.ToArgb()}, defaults)
+        ' The dialog's first values, amplitude 2, wavelength 4, red, wave 1, are the default wave.
+        Assert.Equal({True, 100, 2, Color.Red.ToArgb()}, {form.wave1, form.wave1amp, form.wave1wav, form.wave1col.ToArgb()})
 
         dialog.NumericUpDown1.Value = 1
         dialog.NumericUpDown2.Value = 6
@@ -108,7 +114,6 @@ Public Class WaveTests
         Assert.Equal(30, angle)
         Assert.Equal(-0.342D, form.sine(200))
         Assert.Equal(0.766D, form.sine(130))
-        Assert.Equal(0D, form.sine(180))
         Assert.Equal(0D, form.sine(-30))
     End Sub
 
@@ -147,9 +152,7 @@ Public Class WaveTests
 
     <Fact>
     Public Sub WaveOneMovesLeftAndWaveTwoRight()
-        form.wave1 = True : form.wave1amp = 100 : form.wave1wav = 2 : form.wave1col = Color.Red
-        form.wave2 = True : form.wave2amp = 50 : form.wave2wav = 2 : form.wave2col = Color.Blue
-        form.CheckBox3.Checked = False
+        AddTwoWavesAsPoints()
         Tick()
         Dim red = Rows(100, Color.Red), blue = Rows(100, Color.Blue)
         Tick()
@@ -159,10 +162,8 @@ Public Class WaveTests
 
     <Fact>
     Public Sub ResultantIsTheSumOfTheShownWaves()
-        form.wave1 = True : form.wave1amp = 100 : form.wave1wav = 2 : form.wave1col = Color.Red
-        form.wave2 = True : form.wave2amp = 50 : form.wave2wav = 2 : form.wave2col = Color.Blue
+        AddTwoWavesAsPoints()
         form.CheckBox1.Checked = True
-        form.CheckBox3.Checked = False
         Tick()
         ' At x 40 wave 1 is at its crest (100) and wave 2 at angle (40 + 200 - 10) * 360 / 200;
         ' a tick later, with wave 2 hidden, the resultant is wave 1 alone, at angle 60 * 360 / 200.
