@@ -206,9 +206,11 @@ Public Class Form1
         If CheckBox1.Checked And (wave1 Or wave2) Then draw(g, PictureBox3.BackColor, 1, 2)
         If CheckBox4.Checked Then
             ' The orbs keep their x and ride up and down on the wave orb_direction names.
+            Dim orb As New SolidBrush(PictureBox4.BackColor)
             For x As Integer = 25 To PictureBox1.Width Step 50
-                g.FillEllipse(New SolidBrush(PictureBox4.BackColor), x - orb_size \ 2, middle - waveheight(orb_direction, x) - orb_size \ 2, orb_size, orb_size)
+                g.FillEllipse(orb, x - orb_size \ 2, middle - waveheight(orb_direction, x) - orb_size \ 2, orb_size, orb_size)
             Next
+            orb.Dispose()
         End If
         g.Dispose()
         Dim old As Image = PictureBox1.Image
@@ -237,6 +239,7 @@ Public Class Form1
     Private Sub draw(ByVal g As Graphics, ByVal colour As Color, ByVal first As Integer, ByVal last As Integer)
         Dim stepx As Integer = 1
         If CheckBox7.Checked Then stepx = 10
+        Dim pen As New Pen(colour), brush As New SolidBrush(colour)
         m_Drawing = False
         For x As Integer = 0 To PictureBox1.Width - 1 Step stepx
             Dim y As Integer = PictureBox1.Height \ 2
@@ -245,13 +248,15 @@ Public Class Form1
             Next
             m_newpoint = New Point(x, y)
             If CheckBox3.Checked And m_Drawing Then
-                g.DrawLine(New Pen(colour), m_LastPoint, m_newpoint)
+                g.DrawLine(pen, m_LastPoint, m_newpoint)
             Else
-                g.FillRectangle(New SolidBrush(colour), x, y, 2, 2)
+                g.FillRectangle(brush, x, y, 2, 2)
             End If
             m_LastPoint = m_newpoint
             m_Drawing = True
         Next
+        pen.Dispose()
+        brush.Dispose()
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Unlike Pause, Stop puts the waves back to the start and clears the picture.
