@@ -189,8 +189,8 @@ Public Class Form1
     End Sub
     Private Sub SineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SineToolStripMenuItem.Click
         Dim angle As Integer = Nothing
-        ' The text is converted to Integer implicitly, so text that is not a number throws here.
-        angle = ToolStripTextBox1.Text
+        ' Text that is not a whole number leaves the last result.
+        If Not Integer.TryParse(ToolStripTextBox1.Text, angle) Then Exit Sub
         SineToolStripMenuItem.Text = sine(angle)
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

@@ -115,6 +115,14 @@ Public Class WaveTests
         Assert.Equal(-0.342D, form.sine(200))
         Assert.Equal(0.766D, form.sine(130))
         Assert.Equal(0D, form.sine(-30))
+        ' The hidden "Sine!" item shows the sine of the text box's angle, and text that is not a
+        ' whole number leaves the last result.
+        form.ToolStripTextBox1.Text = "750"
+        form.SineToolStripMenuItem.PerformClick()
+        Assert.Equal("0.5", form.SineToolStripMenuItem.Text)
+        form.ToolStripTextBox1.Text = "abc"
+        form.SineToolStripMenuItem.PerformClick()
+        Assert.Equal("0.5", form.SineToolStripMenuItem.Text)
     End Sub
 
     <Fact>
