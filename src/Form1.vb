@@ -23,7 +23,7 @@ Public Class Form1
         Timer1.Start()
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' PictureBox3 is the swatch under this button that keeps the resultant colour.
         PictureBox3.BackColor = ColorDialog1.Color
     End Sub
@@ -266,7 +266,7 @@ Public Class Form1
         PictureBox1.Image = Nothing
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' PictureBox2 is the swatch under this button that keeps the axis colour.
         PictureBox2.BackColor = ColorDialog1.Color
     End Sub
@@ -276,7 +276,7 @@ Public Class Form1
         PictureBox1.Image = Nothing
     End Sub
     Private Sub ChooseBackColourToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseBackColourToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         PictureBox1.BackColor = ColorDialog1.Color
     End Sub
     Private Sub ToolStripTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Click

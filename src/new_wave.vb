@@ -15,7 +15,7 @@ Public Class new_wave
         End If
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         PictureBox1.BackColor = ColorDialog1.Color
     End Sub
 End Class

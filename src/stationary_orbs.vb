@@ -12,7 +12,7 @@ Public Class stationary_orbs
         Form1.PictureBox4.BackColor = PictureBox1.BackColor
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         PictureBox1.BackColor = ColorDialog1.Color
     End Sub
 End Class

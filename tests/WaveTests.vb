@@ -45,6 +45,15 @@ Public Class WaveTests
         form.CheckBox3.Checked = False
     End Sub
 
+    ''' <summary>A colour dialog on which the user picks green and then presses Cancel.</summary>
+    Private Class CancelledColourDialog
+        Inherits ColorDialog
+        Protected Overrides Function RunDialog(ByVal hwndOwner As IntPtr) As Boolean
+            Color = Color.Green
+            Return False
+        End Function
+    End Class
+
     Private ReadOnly Property Middle As Integer
         Get
             Return form.PictureBox1.Height \ 2
@@ -75,9 +84,12 @@ Public Class WaveTests
     <Fact>
     Public Sub AddNewWaveCancelWritesNothing()
         Dim dialog = wave_program.My.MyProject.Forms.new_wave
+        dialog.ColorDialog1 = New CancelledColourDialog()
+        AddHandler dialog.VisibleChanged, Sub() dialog.Button1.PerformClick()
         Answer(form.AddNewWaveToolStripMenuItem, dialog, dialog.Cancel_Button)
         Assert.False(form.wave1 Or form.wave2)
         Assert.Equal(0, form.wave1amp)
+        Assert.Equal(Color.Red.ToArgb(), dialog.PictureBox1.BackColor.ToArgb())
     End Sub
 
     <Fact>
@@ -85,12 +97,14 @@ Public Class WaveTests
         Dim dialog = wave_program.My.MyProject.Forms.stationary_orbs
         Dim shown As New List(Of Object())
         Dim size As Integer = 30
+        dialog.ColorDialog1 = New CancelledColourDialog()
         AddHandler dialog.VisibleChanged, Sub()
                                               If Not dialog.Visible Then Return
                                               shown.Add({dialog.NumericUpDown1.Value, dialog.RadioButton1.Checked, dialog.PictureBox1.BackColor.ToArgb()})
                                               dialog.NumericUpDown1.Value = size
                                               dialog.RadioButton2.Checked = True
                                               dialog.PictureBox1.BackColor = Color.FromArgb(size, size, size)
+                                              dialog.Button1.PerformClick()
                                           End Sub
         Answer(form.Button7, dialog, dialog.Cancel_Button)
         Assert.Equal({0, 0, Color.Yellow.ToArgb()}, {form.orb_size, form.orb_direction, form.PictureBox4.BackColor.ToArgb()})
@@ -188,6 +202,12 @@ Public Class WaveTests
         form.CheckBox2.Checked = False
         Tick()
         Assert.Empty(Rows(300, Color.Indigo))
+        ' A cancelled colour dialog leaves the axis, resultant and back colours.
+        form.ColorDialog1 = New CancelledColourDialog()
+        form.Button4.PerformClick()
+        form.Button5.PerformClick()
+        form.ChooseBackColourToolStripMenuItem.PerformClick()
+        Assert.Equal({Color.Indigo.ToArgb(), Color.Black.ToArgb(), Color.White.ToArgb()}, {form.PictureBox2.BackColor.ToArgb(), form.PictureBox3.BackColor.ToArgb(), form.PictureBox1.BackColor.ToArgb()})
     End Sub
 
     <Fact>
