@@ -1,6 +1,6 @@
 Public Class Form1
     Dim m_Drawing As Boolean = False
-    Dim m_LastPoint As Point = Nothing, intoo As Integer
+    Dim m_LastPoint As Point = Nothing
     Dim m_newpoint As Point = Nothing
     Public wave1 As Boolean = Nothing
     Public wave1amp As Integer = Nothing
