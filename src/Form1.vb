@@ -43,13 +43,12 @@ Public Class Form1
                 If number > 360 Then number -= 360
             Loop
         End If
-        Dim whogotacos As Boolean = Nothing
-        whogotacos = False
+        Dim negate As Boolean = False
         ' Angles from 181 to 360 drop by 180 and are flagged so the result is negated, since sin(x
         ' + 180) = -sin x. For example, 200 becomes 20 and returns -0.342.
         If number > 180 And number < 361 Then
             number -= 180
-            whogotacos = True
+            negate = True
         End If
         ' Angles from 91 to 180 mirror to 180 - x, since sin(180 - x) = sin x. For example, 130
         ' becomes 50 and returns 0.766, and 180 becomes 0.
@@ -149,7 +148,7 @@ Public Class Form1
         If number = 88 Then result = 0.999
         If number = 89 Then result = 0.999
         If number = 90 Then result = 1.0
-        If whogotacos Then
+        If negate Then
             result = 0 - result
         End If
         Return result
