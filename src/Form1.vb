@@ -199,7 +199,11 @@ Public Class Form1
         Dim picture As New Bitmap(PictureBox1.Width, PictureBox1.Height)
         Dim g As Graphics = Graphics.FromImage(picture)
         Dim middle As Integer = PictureBox1.Height \ 2
-        If CheckBox2.Checked Then g.DrawLine(New Pen(PictureBox2.BackColor), 0, middle, PictureBox1.Width, middle)
+        If CheckBox2.Checked Then
+            Dim axis As New Pen(PictureBox2.BackColor)
+            g.DrawLine(axis, 0, middle, PictureBox1.Width, middle)
+            axis.Dispose()
+        End If
         If wave1 And CheckBox5.Checked Then draw(g, wave1col, 1, 1)
         If wave2 And CheckBox6.Checked Then draw(g, wave2col, 2, 2)
         If CheckBox1.Checked And (wave1 Or wave2) Then draw(g, PictureBox3.BackColor, 1, 2)
